@@ -52,7 +52,7 @@ Module Module1
         End If
         If nume = "VIII" Then
             Console.WriteLine()
-            Console.WriteLine("VII")
+            Console.WriteLine("VIII")
 
         End If
         If nume = "IX" Then
@@ -102,7 +102,7 @@ Module Module1
         End If
         If nume = "XVIII" Then
             Console.WriteLine()
-            Console.WriteLine("XIVIII")
+            Console.WriteLine("XVIII")
 
         End If
         If nume = "XIX" Then
@@ -217,7 +217,7 @@ Module Module1
         End If
         If nume = "XLI" Then
             Console.WriteLine()
-            Console.WriteLine("XL")
+            Console.WriteLine("XLI")
 
         End If
         If nume = "XLII" Then
@@ -352,7 +352,7 @@ Module Module1
         End If
         If nume = "LXVIII" Then
             Console.WriteLine()
-            Console.WriteLine("XLVII")
+            Console.WriteLine("XLVIII")
 
         End If
         If nume = "LXIX" Then

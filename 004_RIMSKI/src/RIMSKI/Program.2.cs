@@ -99,10 +99,10 @@ namespace rimski
             else if (d < 9)
             {
                 res.Add('L');
-                for (int j = 1; j <= d % 5 + 1; j++)
+                for (int j = 1; j <= d % 5; j++)
                     res.Add('X');
             }
-            else if (broj == 9)
+            else if (d == 9)
             {
                 res.Add('X');
                 res.Add('C');
@@ -123,7 +123,7 @@ namespace rimski
             else if (e < 9)
             {
                 res.Add('V');
-                for (int j = 1; j <= d % 5 + 1; j++)
+                for (int j = 1; j <= e % 5; j++)
                     res.Add('I');
             }
             else if (e == 9)
