@@ -30,15 +30,25 @@ public class ProgramTests
     [Theory]
     [InlineData("3", "23")]
     [InlineData("12", "44")]
+    [InlineData("1000", "84")]
     public void FibonaciPrintsTwoDigitsOfTheFibonacciString(string input, string expected) =>
         Assert.Equal(Lines(expected), Run("FIBONACI.Program, FIBONACI", Lines(input)));
 
     [Fact]
-    public void CifreCountsTheDigit() =>
-        Assert.Equal(Lines("21"), Run("CIFRE.Program, CIFRE", Lines("1", "345")));
+    public void FibonaciRefusesAPositionWithNoTwoDigits() =>
+        Assert.IsType<ArgumentOutOfRangeException>(Assert.Throws<TargetInvocationException>(
+            () => Run("FIBONACI.Program, FIBONACI", Lines("0"))).InnerException);
+
+    [Theory]
+    [InlineData("345", "175")]
+    [InlineData("5", "1")]
+    public void CifreCountsTheDigitFromOneToTheNumber(string number, string expected) =>
+        Assert.Equal(Lines(expected), Run("CIFRE.Program, CIFRE", Lines("1", number)));
 
     [Theory]
     [InlineData("LXVI", "XLIV")]
+    [InlineData("LIX", "XLI")]
+    [InlineData("LXXXI", "LXXIX")]
     [InlineData("vi", "vi")]
     public void RimskiProgramRearrangesListedNumeralsAndEchoesTheRest(string input, string expected) =>
         Assert.Equal(Lines(expected), Run("RIMSKI.Program, RIMSKI", Lines(input)));
@@ -48,6 +58,8 @@ public class ProgramTests
     [InlineData("VII", "VII")]
     [InlineData("XC", "XC")]
     [InlineData("LXXII", "LXXII")]
+    [InlineData("XXXI", "XXIX")]
+    [InlineData("LIX", "XLI")]
     public void RimskiTwoWritesTheSmallerNumeral(string input, string expected) =>
         Assert.Equal(expected, Run("rimski.Program, RIMSKI", Lines(input)));
 }

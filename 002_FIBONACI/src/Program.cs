@@ -1,4 +1,5 @@
 using System;
+using System.Numerics;
 
 namespace FIBONACI
 {
@@ -7,11 +8,10 @@ namespace FIBONACI
         static void Main(string[] args)
         {
             int n = Convert.ToInt32(Console.ReadLine());
-            long f0 = 1;
-            long f1 = 1;
+            BigInteger f0 = 1;
+            BigInteger f1 = 1;
             string str = "";
-            // Each pass appends two terms and advances both. Unchecked long addition wraps after a
-            // few dozen passes, so later chunks may contain minus signs.
+            // Each pass appends two terms and advances both.
             for (int i = 0; i < 1000; i++)
             {
                 str = str + f0.ToString() + f1.ToString();
@@ -19,7 +19,7 @@ namespace FIBONACI
                 f1 = f1 + f0;
             }
             // Substring(n - 1, 2) needs n - 1 + 2 <= Length. When that fails, str keeps the whole
-            // digit string and the else branch prints all of it.
+            // digit string, and the else branch refuses it as no answer for n.
             if (n >= 1 && n + 1 <= str.Length)
             {
                 str = str.Substring(n - 1, 2);
@@ -38,6 +38,7 @@ namespace FIBONACI
             }
             else
             {
+                if (str.Length != 2) throw new ArgumentOutOfRangeException(nameof(n));
                 Console.WriteLine(str);
                 Console.ReadLine();
             }

@@ -32,9 +32,9 @@ namespace CIFRE
                 k++;
             }
             e = e / 10;
-            // With z "345", k ends at 2 and e at 10, so a starts at 20.
+            // With z "345", k ends at 2 and e at 10, so a starts at 20, the count in 1 to 99, and i runs from 100.
             a = k * e;
-            for (long i = b - (b % e); i <= b; i++)
+            for (long i = e * 10; i <= b; i++)
             {
                 a = a + sad(c, i);
             }

@@ -12,6 +12,8 @@ Public Class Module1Tests
     <Theory>
     <InlineData("VI", "IV")>
     <InlineData("VIII", "VIII")>
+    <InlineData("XVIII", "XVIII")>
+    <InlineData("LXVIII", "XLVIII")>
     Public Sub PrintsAnEmptyLineThenTheRearrangedNumeral(input As String, expected As String)
         Assert.Equal(Environment.NewLine & expected & Environment.NewLine, Run(input))
     End Sub

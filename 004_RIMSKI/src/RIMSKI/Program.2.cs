@@ -68,9 +68,14 @@ namespace rimski
                 d = 4;
             if (edinici == 6)
                 e = 4;
-            else if (edinici == 1 && d > 0 && d != 3 && d != 4 && d != 5 && d != 9)
+            else if (edinici == 1 && d > 0 && d != 4 && d != 5 && d != 9)
             {
                 e = 9;
+                d--;
+            }
+            else if (edinici == 9 && d == 5)
+            {
+                e = 1;
                 d--;
             }
             int broj = 10 * d + e;

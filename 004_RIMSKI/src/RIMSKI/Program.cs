@@ -75,7 +75,7 @@ namespace RIMSKI
             if (s == "LVI") s = "LIV";
             if (s == "LVII") s = "LVII";
             if (s == "LVIII") s = "LVIII";
-            if (s == "LIX") s = "LIX";
+            if (s == "LIX") s = "XLI";
             // LX is 60 and XL is 40, so LXIV becomes XLIV.
             if (s == "LX") s = "XL";
             if (s == "LXI") s = "XLI";
@@ -99,7 +99,7 @@ namespace RIMSKI
             if (s == "LXXVIII") s = "LXXVIII";
             if (s == "LXXVIX") s = "LXXIX";
             if (s == "LXXX") s = "LXXX";
-            if (s == "LXXXI") s = "LXXXI";
+            if (s == "LXXXI") s = "LXXIX";
             if (s == "LXXXII") s = "LXXXII";
             if (s == "LXXXIII") s = "LXXXIII";
             if (s == "LXXXIV") s = "LXXXIV";
