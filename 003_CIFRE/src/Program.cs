@@ -8,7 +8,7 @@ namespace CIFRE
         /// <summary>
         /// Counts decimal digits of b equal to c; b of zero or below gives 0.
         /// </summary>
-        static int sad (int c, long b)
+        static int CountDigit (int c, long b)
         {
             int a = 0;
             while (b > 0)
@@ -36,7 +36,7 @@ namespace CIFRE
             a = k * e;
             for (long i = e * 10; i <= b; i++)
             {
-                a = a + sad(c, i);
+                a = a + CountDigit(c, i);
             }
             Console.WriteLine(a);
         }
